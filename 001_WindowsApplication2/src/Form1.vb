@@ -24,8 +24,9 @@ Public Class Form1
 
     Private Sub lstlista_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstlista.SelectedIndexChanged
         ' Runs on every selection change, including those from Delete removals, so the text box
-        ' follows what stays selected.
-        txtNombre.Text = lstlista.GetItemText(lstlista.SelectedItem)
+        ' follows what stays selected. With none selected it is emptied: Mono's GetItemText throws
+        ' on Nothing, so "" stands in for it.
+        txtNombre.Text = lstlista.GetItemText(If(lstlista.SelectedItem, ""))
     End Sub
 
     Private Sub txtNombre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNombre.TextChanged
