@@ -1,0 +1,36 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class frmFacturaTests
+    Implements IDisposable
+
+    Private ReadOnly form As New frmFactura
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function Find(ByVal name As String) As Object
+        Return form.Controls(name)
+    End Function
+
+    <Fact>
+    Public Sub LlevarCalculoFillsSubtotalDiscountVatAndTotal()
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
+        Find("txtV1").Text = "10"
+        Find("txtcan1").Text = "2"
+        Find("txtV2").Text = "20"
+        Find("txtcan2").Text = "3"
+        Find("txtDTO").Text = "10"
+        Find("txtIVA").Text = "21"
+        Find("btns").PerformClick()
+        Assert.Equal("80", Find("txtS").Text)
+        Assert.Equal("8", Find("txtRDTO").Text)
+        Assert.Equal("72", Find("txtSD").Text)
+        Assert.Equal("87.12", Find("txtRIVA").Text)
+        Assert.Equal("87.12", Find("txtTOTAL").Text)
+    End Sub
+End Class
