@@ -8,9 +8,9 @@ Public Class Form1
     Dim btp As Double
 
     Private Sub Btn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn0.Click
-        ' Comparing the text with 0 converts it to a number, so a display reading zero is replaced
-        ' by the digit instead of having it appended.
-        If TxtDisplay.Text = 0 Then
+        ' Comparing the text with "0" replaces only a display reading exactly zero by the digit;
+        ' "0," and an empty display get the digit appended.
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 0
         Else
             TxtDisplay.Text = TxtDisplay.Text & 0
@@ -18,7 +18,7 @@ Public Class Form1
     End Sub
 
     Private Sub Btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn1.Click
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 1
         Else
             TxtDisplay.Text = TxtDisplay.Text & 1
@@ -27,7 +27,7 @@ Public Class Form1
 
     Private Sub Btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn2.Click
 
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 2
         Else
             TxtDisplay.Text = TxtDisplay.Text & 2
@@ -35,7 +35,7 @@ Public Class Form1
     End Sub
 
     Private Sub Btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn3.Click
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 3
         Else
             TxtDisplay.Text = TxtDisplay.Text & 3
@@ -43,7 +43,7 @@ Public Class Form1
     End Sub
 
     Private Sub Btn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn4.Click
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 4
         Else
             TxtDisplay.Text = TxtDisplay.Text & 4
@@ -52,7 +52,7 @@ Public Class Form1
 
     Private Sub Btn5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn5.Click
 
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 5
         Else
             TxtDisplay.Text = TxtDisplay.Text & 5
@@ -60,7 +60,7 @@ Public Class Form1
     End Sub
 
     Private Sub Btn6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn6.Click
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 6
         Else
             TxtDisplay.Text = TxtDisplay.Text & 6
@@ -68,7 +68,7 @@ Public Class Form1
     End Sub
 
     Private Sub Btn7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn7.Click
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 7
         Else
             TxtDisplay.Text = TxtDisplay.Text & 7
@@ -76,7 +76,7 @@ Public Class Form1
     End Sub
 
     Private Sub Btn8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn8.Click
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 8
         Else
             TxtDisplay.Text = TxtDisplay.Text & 8
@@ -85,7 +85,7 @@ Public Class Form1
 
     Private Sub Btn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn9.Click
 
-        If TxtDisplay.Text = 0 Then
+        If TxtDisplay.Text = "0" Then
             TxtDisplay.Text = 9
         Else
             TxtDisplay.Text = TxtDisplay.Text & 9
