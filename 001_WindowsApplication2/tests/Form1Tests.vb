@@ -1,21 +1,5 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly form As New Form1
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
-
-    Private Function Find(ByVal name As String) As Object
-        Return form.Controls(name)
-    End Function
+    Inherits FormTests(Of Form1)
 
     Private Sub AddNames(ByVal ParamArray names As String())
         For Each name As String In names

@@ -1,21 +1,5 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class frmFacturaTests
-    Implements IDisposable
-
-    Private ReadOnly form As New frmFactura
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
-
-    Private Function Find(ByVal name As String) As Object
-        Return form.Controls(name)
-    End Function
+    Inherits FormTests(Of frmFactura)
 
     <Fact>
     Public Sub LlevarCalculoFillsSubtotalDiscountVatAndTotal()

@@ -1,24 +1,11 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class Form1Tests
-    Implements IDisposable
-
-    Private ReadOnly form As New Form1
+    Inherits FormTests(Of Form1)
 
     Public Sub New()
-        form.Show()
         Find("Txthoras").Text = "2"
         Find("Txtmin").Text = "3"
         Find("Txtseg").Text = "5"
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
-
-    Private Function Find(ByVal name As String) As Object
-        Return form.Controls(name)
-    End Function
 
     <Fact>
     Public Sub LlevarCuentaThenTotalSegundos()
