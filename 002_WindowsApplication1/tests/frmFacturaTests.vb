@@ -17,4 +17,16 @@ Public Class frmFacturaTests
         Assert.Equal("87.12", Find("txtRIVA").Text)
         Assert.Equal("87.12", Find("txtTOTAL").Text)
     End Sub
+
+    <Fact>
+    Public Sub DecimalCommaSubtotalKeepsItsDecimals()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Find("txtV1").Text = "12.5"
+        Find("txtcan1").Text = "1"
+        Find("txtDTO").Text = "10"
+        Find("txtIVA").Text = "21"
+        Find("btns").PerformClick()
+        Assert.Equal("1,25", Find("txtRDTO").Text)
+        Assert.Equal("13,6125", Find("txtTOTAL").Text)
+    End Sub
 End Class
