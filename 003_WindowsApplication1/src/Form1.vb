@@ -2,15 +2,15 @@ Public Class Form1
 
     Private Sub Txthsegh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txthseg.TextChanged
         ' Hours reach seconds through two factors of 60, so 2 hours gives 7200.
-        Txthseg.Text = Val((Txthoras.Text) * 60) * 60
+        Txthseg.Text = Val(Txthoras.Text) * 60 * 60
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'multipluca horas,min y seg 
-        Txthseg.Text = Val((Txthoras.Text) * 60) * 60
+        Txthseg.Text = Val(Txthoras.Text) * 60 * 60
         ' Minutes times 60, so 3 gives 180.
-        txtmins.Text = Val((Txtmin.Text) * 60)
-        Txtss.Text = Val((Txtseg.Text) * 1)
+        txtmins.Text = Val(Txtmin.Text) * 60
+        Txtss.Text = Val(Txtseg.Text) * 1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -22,11 +22,11 @@ Public Class Form1
     ''' replaced.
     ''' </summary>
     Private Sub txtmins_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmins.TextChanged
-        txtmins.Text = Val((Txtmin.Text) * 60)
+        txtmins.Text = Val(Txtmin.Text) * 60
     End Sub
 
     Private Sub Txtss_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txtss.TextChanged
-        Txtss.Text = Val((Txtseg.Text) * 1)
+        Txtss.Text = Val(Txtseg.Text) * 1
     End Sub
 
     Private Sub txtsegtotales_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtsegtotales.TextChanged

@@ -35,4 +35,15 @@ Public Class Form1Tests
         Find("txtsegtotales").Text = "1"
         Assert.Equal("7385", Find("txtsegtotales").Text)
     End Sub
+
+    <Fact>
+    Public Sub EmptyBoxesCountAsZero()
+        For Each name As String In {"Txthoras", "Txtmin", "Txtseg"}
+            Find(name).Text = ""
+        Next
+        Find("Button1").PerformClick()
+        For Each name As String In {"Txthseg", "txtmins", "Txtss"}
+            Assert.Equal("0", Find(name).Text)
+        Next
+    End Sub
 End Class
