@@ -99,6 +99,10 @@ Public Class Form1
             ' length.
             TxtDisplay.Text = (Mid(TxtDisplay.Text, 1, Len(TxtDisplay.Text) - 1))
         End If
+        ' What no longer reads as a number, such as "" or "-", becomes 0 for the operators, and a
+        ' deleted comma can be typed again.
+        If Not IsNumeric(TxtDisplay.Text) Then TxtDisplay.Text = 0
+        Btnpunto.Enabled = InStr(TxtDisplay.Text, ",") = 0
     End Sub
 
     Private Sub Btnmas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnmas.Click
@@ -125,6 +129,7 @@ Public Class Form1
             ' This is Double division, so a divisor of 0 gives infinity rather than an exception.
             TxtDisplay.Text = dbl / TxtDisplay.Text
         End If
+        Btnpunto.Enabled = InStr(TxtDisplay.Text, ",") = 0
     End Sub
 
     Private Sub Btnmen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnmen.Click
@@ -153,7 +158,7 @@ Public Class Form1
         str = "raiz"
         ' Raising to 0.5 gives the square root, so 9 shows 3.
         TxtDisplay.Text = dbl ^ (0.5)
-        Btnpunto.Enabled = True
+        Btnpunto.Enabled = InStr(TxtDisplay.Text, ",") = 0
     End Sub
 
     Private Sub BtnPorce_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPorce.Click
@@ -161,17 +166,19 @@ Public Class Form1
         str = "porcentaje"
         ' 50 becomes 0.5.
         TxtDisplay.Text = dbl / 100
-        Btnpunto.Enabled = True
+        Btnpunto.Enabled = InStr(TxtDisplay.Text, ",") = 0
     End Sub
 
     Private Sub BtnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnC.Click
         ' Unlike Ce, this also drops the stored first operand.
         TxtDisplay.Text = 0
         dbl = 0
+        Btnpunto.Enabled = True
     End Sub
 
     Private Sub btnCe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCe.Click
         TxtDisplay.Text = 0
+        Btnpunto.Enabled = True
     End Sub
     
     Private Sub BtnX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnX.Click
@@ -179,7 +186,7 @@ Public Class Form1
         str = " uno sobre x "
         ' 4 gives 0.25, and 0 gives infinity.
         TxtDisplay.Text = 1 / dbl
-        Btnpunto.Enabled = True
+        Btnpunto.Enabled = InStr(TxtDisplay.Text, ",") = 0
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -195,7 +202,8 @@ Public Class Form1
         btp = 1
 
         ' Disabling the button after one comma allows a single decimal separator per number. The
-        ' operator and function handlers enable it again.
+        ' operators, C and Ce enable it again; the functions, = and Del do so when the display
+        ' holds no comma.
         If (btp = 1) Then
             Btnpunto.Enabled = False
         End If
