@@ -15,7 +15,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub NumberEntry()
         UseSpanishCulture()
-        Assert.Equal("0,5", Press("Btnpunto", "Btn5"))
+        Assert.Equal("0,5", Press("Btn0", "Btnpunto", "Btn5"))
         Assert.False(Find("Btnpunto").Enabled)
         Assert.Equal("2,5", Press("Btnmas", "Btn2", "Btnpunto", "Btn5"))
         Assert.False(Find("Btnpunto").Enabled)
