@@ -1,6 +1,6 @@
 Public Class Form1
 
-    Private Sub Txthsegh_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txthseg.TextChanged
+    Private Sub Txthseg_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txthseg.TextChanged
         ' Hours reach seconds through two factors of 60, so 2 hours gives 7200.
         Txthseg.Text = Val(Txthoras.Text) * 60 * 60
     End Sub
